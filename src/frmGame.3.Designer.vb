@@ -1,0 +1,4 @@
+Partial Class frmGame
+    Inherits System.Windows.Forms.Form
+
+End Class
