@@ -325,9 +325,9 @@ Partial Public Class frmGame
             Case 101
                 Slot_17.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot17 = 101
-                ' Value 101 raises s18SpecialAction2. Values 101 and 102 both show Star_Box, so
+                ' Value 101 raises s17SpecialAction2. Values 101 and 102 both show Star_Box, so
                 ' the flag raised is the only thing that differs between them.
-                Storage.s18SpecialAction2 = True
+                Storage.s17SpecialAction2 = True
             Case 102
                 Slot_17.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot17 = 102

@@ -133,7 +133,7 @@ Partial Class frm_Main_Menu
         'btnWebsite
         '
         Me.btnWebsite.BackColor = System.Drawing.Color.Transparent
-        Me.btnWebsite.BackgroundImage = My.Resources.Resources.Visit_ALTETRO
+        Me.btnWebsite.BackgroundImage = My.Resources.Resources.Visit_UOK
         Me.btnWebsite.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.btnWebsite.Location = New System.Drawing.Point(338, 490)
         Me.btnWebsite.Name = "btnWebsite"

@@ -192,7 +192,7 @@ Public Class frm_Main_Menu
     End Sub
 
     Private Sub btnWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWebsite.Click
-        Process.Start("http://www.redfield.example")
+        Process.Start("xdg-open", "http://www.redfield.example")
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
