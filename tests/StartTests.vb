@@ -6,9 +6,8 @@ Public Class StartTests
     <Fact>
     Public Sub StartOpensSplashAndItsFifthTickOpensTheMenu()
         Dim app As New MyApplication()
-        Dim hidden = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-        GetType(MyApplication).GetMethod("OnCreateMainForm", hidden).Invoke(app, Nothing)
-        Dim splash = Assert.IsType(Of Splash)(GetType(MyApplication).GetProperty("MainForm", hidden).GetValue(app))
+        GetType(MyApplication).GetMethod("OnCreateMainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(app, Nothing)
+        Dim splash = Assert.IsType(Of Splash)(Hidden(app, "MainForm"))
         splash.Show()
         For tick = 1 To 4
             Raise(splash.Timer, "OnTick")

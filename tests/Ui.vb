@@ -15,6 +15,11 @@ Module Ui
         method.Invoke(target, {If(args, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>Reads a property that the program's base classes keep protected.</summary>
+    Function Hidden(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(target)
+    End Function
+
     Sub Click(ByVal control As Control)
         Raise(control, "OnClick")
     End Sub
