@@ -82,7 +82,6 @@ Partial Class Options
         'rbSFXOn
         '
         Me.rbSFXOn.AutoSize = True
-        Me.rbSFXOn.Checked = True
         Me.rbSFXOn.Location = New System.Drawing.Point(23, 17)
         Me.rbSFXOn.Name = "rbSFXOn"
         Me.rbSFXOn.Size = New System.Drawing.Size(39, 17)
@@ -126,7 +125,6 @@ Partial Class Options
         'rbBackMusicOn
         '
         Me.rbBackMusicOn.AutoSize = True
-        Me.rbBackMusicOn.Checked = True
         Me.rbBackMusicOn.Location = New System.Drawing.Point(23, 17)
         Me.rbBackMusicOn.Name = "rbBackMusicOn"
         Me.rbBackMusicOn.Size = New System.Drawing.Size(39, 17)

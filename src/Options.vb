@@ -2,6 +2,13 @@ Public Class Options
 
     Dim storage As New Storage
 
+    Private Sub Options_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        rbSFXOn.Checked = storage.SoundFX
+        rbSFXOff.Checked = Not storage.SoundFX
+        rbBackMusicOn.Checked = storage.BackGroundMusic
+        rbBackMusicOff.Checked = Not storage.BackGroundMusic
+    End Sub
+
     ''' <summary>
     ''' Fires on both checking and unchecking, and the handler never reads Checked.
     ''' </summary>
@@ -15,8 +22,8 @@ Public Class Options
 
     Private Sub rbBackMusicOn_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbBackMusicOn.CheckedChanged
         storage.BackGroundMusic = True
-        ' The designer checks this button during construction, so this also calls play() whenever
-        ' the options window is created.
+        ' Options_Load checks this button when music is on, so play() also runs then, on music
+        ' that is already playing.
         frmGame.AxWindowsMediaPlayer1.Ctlcontrols.play()
     End Sub
 

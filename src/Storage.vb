@@ -201,9 +201,9 @@ Public Class Storage
             Return bolHasSpecial
         End Get
         Set(value As Integer)
-            ' The assigned value is ignored, and any assignment, even 0, sets the flag to True.
-            ' Only writing bolHasSpecial directly sets it back to False.
-            bolHasSpecial = True
+            ' 0 clears the flag and any other value sets it, so the -1 that the getter gives
+            ' for True reads back as True.
+            bolHasSpecial = value
         End Set
     End Property
     ''' <summary>

@@ -319,7 +319,7 @@ Partial Public Class frmGame
                 ' it.
                 Storage.s8SpecialAction1 = True
             ' Values 101 and 102 both show Star_Box, so the picture alone cannot tell them apart.
-            ' Any logic that needs to distinguish them has to read Storage.Slot8 or the flags, not
+            ' Any logic that needs to distinguish them has to read Storage.Slot8, not the flags or
             ' the image.
             Case 101
                 Slot_8.BackgroundImage = My.Resources.Star_Box
@@ -328,7 +328,7 @@ Partial Public Class frmGame
             Case 102
                 Slot_8.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot8 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s8SpecialAction2 = True
         End Select
     End Sub
 End Class

@@ -337,7 +337,7 @@ Partial Public Class frmGame
             Case 102
                 Slot_9.BackgroundImage = My.Resources.Resources.Star_Box
                 Storage.Slot9 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s9SpecialAction2 = True
 
 
         End Select

@@ -344,12 +344,12 @@ Partial Public Class frmGame
                 Storage.Slot10 = 101
                 Storage.s10SpecialAction2 = True
 
-            ' 102 uses the same Star_Box picture as 101, so on the board the two values look
-            ' identical. They differ only in which flag the case sets.
+            ' 102 uses the same Star_Box picture as 101, and sets the same flag, so on the board
+            ' the two values look identical. Only Storage.Slot10 tells them apart.
             Case 102
                 Slot_10.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot10 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s10SpecialAction2 = True
 
         End Select
 

@@ -127,9 +127,9 @@ Partial Public Class frmGame
             ' Value 101 shows the star tile and sets s11SpecialAction2 to True. Like the money-box
             ' flag, it is never reset here.
             Case 101 : Slot_11.BackgroundImage = My.Resources.Star_Box : Storage.Slot11 = 101 : Storage.s11SpecialAction2 = True
-            ' Value 102 draws the same star picture as 101, but it sets s1SpecialAction2 instead.
-            ' The two values can't be told apart on screen, only by the flag each one raises.
-            Case 102 : Slot_11.BackgroundImage = My.Resources.Star_Box : Storage.Slot11 = 102 : Storage.s1SpecialAction2 = True
+            ' Value 102 draws the same star picture as 101 and sets the same s11SpecialAction2.
+            ' The two values can't be told apart on screen, only by Storage.Slot11.
+            Case 102 : Slot_11.BackgroundImage = My.Resources.Star_Box : Storage.Slot11 = 102 : Storage.s11SpecialAction2 = True
         End Select
     End Sub
 

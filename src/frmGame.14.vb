@@ -345,7 +345,7 @@ Partial Public Class frmGame
         ElseIf Storage.Slot12 = 102 Then
             Slot_12.BackgroundImage = My.Resources.Star_Box
             Storage.Slot12 = 102
-            Storage.s1SpecialAction2 = True
+            Storage.s12SpecialAction2 = True
         End If
 
     End Sub

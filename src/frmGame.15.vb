@@ -330,11 +330,11 @@ Partial Public Class frmGame
                 Storage.Slot13 = 101
                 Storage.s13SpecialAction2 = True
             ' 102 shows the same Star_Box picture as 101, so the two values look identical on
-            ' screen. Only the flag set below tells them apart.
+            ' screen. They set the same flag, and only Storage.Slot13 tells them apart.
             Case 102
                 Slot_13.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot13 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s13SpecialAction2 = True
         End Select
     End Sub
 End Class

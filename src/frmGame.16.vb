@@ -328,17 +328,16 @@ Partial Public Class frmGame
                 ' Slot14 later goes back to a plain number.
                 Storage.s14SpecialAction1 = True
             ' Value 101 shows the Star_Box picture. Value 102 shows the same picture, so a player
-            ' cannot tell the two apart on the board. Only the flag each one sets is different.
+            ' cannot tell the two apart on the board. Only Storage.Slot14 is different.
             Case = 101
                 Slot_14.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot14 = 101
                 Storage.s14SpecialAction2 = True
-            ' This case shows the same picture as 101, but it sets s1SpecialAction2 instead of a
-            ' flag with the s14 prefix.
+            ' This case shows the same picture as 101 and sets the same s14SpecialAction2.
             Case = 102
                 Slot_14.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot14 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s14SpecialAction2 = True
 
 
         End Select

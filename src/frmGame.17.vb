@@ -336,7 +336,7 @@ Partial Public Class frmGame
             Case 102
                 Slot_15.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot15 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s15SpecialAction2 = True
         End Select
     End Sub
 #End Region

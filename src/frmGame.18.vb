@@ -328,17 +328,16 @@ Partial Public Class frmGame
                 ' bonus has to reset it.
                 Storage.s16SpecialAction1 = True    'Money Box'
             ' 101 and 102 show the same star box picture, so the player cannot tell them apart on
-            ' screen. They differ only in the flag each one sets.
+            ' screen. They set the same flag and differ only in Storage.Slot16.
             Case 101   'Star Box'
                 Slot_16.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot16 = 101
                 Storage.s16SpecialAction2 = True
-            ' This case sets s1SpecialAction2 rather than the s16 flag used by 101. Any change to
-            ' how star boxes trigger their bonus has to treat 101 and 102 separately.
+            ' This case sets the same s16 flag as 101, so both trigger the same star bonus.
             Case 102
                 Slot_16.BackgroundImage = My.Resources.Star_Box     'Star Box'
                 Storage.Slot16 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s16SpecialAction2 = True
         End Select
     End Sub
 #End Region

@@ -325,14 +325,14 @@ Partial Public Class frmGame
             Case 101
                 Slot_17.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot17 = 101
-                ' Value 101 raises s17SpecialAction2. Values 101 and 102 both show Star_Box, so
-                ' the flag raised is the only thing that differs between them.
+                ' Value 101 raises s17SpecialAction2. Values 101 and 102 both show Star_Box, and
+                ' both raise the same flag; only Storage.Slot17 differs between them.
                 Storage.s17SpecialAction2 = True
             Case 102
                 Slot_17.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot17 = 102
-                ' Value 102 raises s1SpecialAction2 with the same Star_Box picture as value 101.
-                Storage.s1SpecialAction2 = True
+                ' Value 102 raises s17SpecialAction2 with the same Star_Box picture as value 101.
+                Storage.s17SpecialAction2 = True
         End Select
     End Sub
 #End Region

@@ -595,8 +595,8 @@ Partial Public Class frmGame
         If SpinAnim = 0 Then
             SpinTimer.Stop()
             ' Buttons come back only here, at the end of the animation, so the board cannot be
-            ' clicked while the reels are still changing.
-            EnableButtons()
+            ' clicked while the reels are still changing, and not while the replay prompt is open.
+            If Not Play_Again.Visible Then EnableButtons()
             Spinner()
             SpinAnim = 20
         Else

@@ -335,11 +335,11 @@ Partial Public Class frmGame
                 ' a number into the square afterwards does not clear it.
                 Storage.s18SpecialAction2 = True
             ' This shows the same Star_Box image as 101, so the two values look the same on the
-            ' board. They differ only in which flag the case sets.
+            ' board. They set the same flag and differ only in Storage.Slot18.
             Case 102
                 Slot_18.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot18 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s18SpecialAction2 = True
         End Select
     End Sub
 #End Region

@@ -324,7 +324,7 @@ Partial Public Class frmGame
                 Storage.Slot19 = 100
                 Storage.s19SpecialAction1 = True
             ' Values 101 and 102 both draw Star_Box, so the picture alone cannot tell them apart.
-            ' Only the value in Storage.Slot19 and the flag that was raised show which one the
+            ' Only the value in Storage.Slot19, not the flag that was raised, shows which one the
             ' square holds.
             Case 101
                 Slot_19.BackgroundImage = My.Resources.Star_Box
@@ -333,7 +333,7 @@ Partial Public Class frmGame
             Case 102
                 Slot_19.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot19 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s19SpecialAction2 = True
         End Select
 
     End Sub

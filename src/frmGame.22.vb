@@ -455,12 +455,11 @@ Partial Public Class frmGame
                 Storage.Slot20 = 101
                 Storage.s20SpecialAction2 = True
                 Exit Select
-            ' 102 shares the star picture with 101 but sets a different flag from 101. Code that
-            ' checks for the star bonus has to look at the flag this branch sets.
+            ' 102 shares the star picture and the s20SpecialAction2 flag with 101.
             Case 102
                 Me.Slot_20.BackgroundImage = My.Resources.Resources.Star_Box
                 Storage.Slot20 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s20SpecialAction2 = True
                 Exit Select
         End Select
 

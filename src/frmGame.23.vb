@@ -325,18 +325,17 @@ Partial Public Class frmGame
                 ' the square is later reloaded with a numbered value, a flag set by an earlier
                 ' special tile stays set unless something else clears it.
                 Storage.s21SpecialAction1 = True
-            ' 101 and 102 both show Star_Box, so the picture alone cannot tell them apart. Only
-            ' the stored value and the flag each one sets make the difference.
+            ' 101 and 102 both show Star_Box, so the picture alone cannot tell them apart. They
+            ' set the same flag, so only the stored value makes the difference.
             Case 101
                 Slot_21.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot21 = 101
                 Storage.s21SpecialAction2 = True
-            ' This branch sets a different flag from the 101 branch. Changing which flag a star
-            ' value sets changes which bonus the rest of the game sees.
+            ' This branch sets the same flag as the 101 branch, so both give the same star bonus.
             Case 102
                 Slot_21.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot21 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s21SpecialAction2 = True
         End Select
     End Sub
 End Class

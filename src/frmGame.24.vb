@@ -321,7 +321,7 @@ Partial Public Class frmGame
                 ' True and never sets it back to False.
                 Storage.s22SpecialAction1 = True
             ' 101 and 102 use the same Star_Box picture, so the board shows no difference between
-            ' them. Only the flag each one sets tells them apart.
+            ' them. They set the same flag, so only Storage.Slot22 tells them apart.
             Case 101
                 Slot_22.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot22 = 101
@@ -329,7 +329,7 @@ Partial Public Class frmGame
             Case 102
                 Slot_22.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot22 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s22SpecialAction2 = True
         End Select
     End Sub
 End Class

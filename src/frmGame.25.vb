@@ -323,8 +323,8 @@ Partial Public Class frmGame
                 ' The flag is set on every call that finds 100, not only the first, so reloading
                 ' the picture also re-raises the pending action.
                 Storage.s23SpecialAction1 = True
-            ' 101 and 102 show the same star picture. Only the value kept in Slot23 and the flag
-            ' each one sets tell them apart, so the picture alone cannot be used to tell which
+            ' 101 and 102 show the same star picture. Only the value kept in Slot23 tells them
+            ' apart, as both set the same flag, so the picture alone cannot be used to tell which
             ' star is on the square.
             Case 101
                 Slot_23.BackgroundImage = My.Resources.Star_Box
@@ -333,7 +333,7 @@ Partial Public Class frmGame
             Case 102
                 Slot_23.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot23 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s23SpecialAction2 = True
         End Select
     End Sub
 #End Region

@@ -439,7 +439,7 @@ Partial Public Class frmGame
                 Slot_24.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot24 = 102
 
-                Storage.s1SpecialAction2 = True 'Set Special Action (Super Star)
+                Storage.s24SpecialAction2 = True 'Set Special Action (Super Star)
 
         End Select
     End Sub

@@ -437,7 +437,7 @@ Partial Public Class frmGame
             Case 102
                 Slot_25.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot25 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s25SpecialAction2 = True
 
         End Select
 

@@ -403,10 +403,8 @@ Partial Public Class frmGame
     ''' </summary>
     Private Sub Slot_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot_2.Click
 
-        ' And binds tighter than Or in VB. The limit of 99 therefore applies only to the
-        ' comparison with MatchSlot5; the first four comparisons match at any value.
         If Storage.Slot2 = Storage.MatchSlot1 Or Storage.Slot2 = Storage.MatchSlot2 Or Storage.Slot2 = _
-           Storage.MatchSlot3 Or Storage.Slot2 = Storage.MatchSlot4 Or Storage.Slot2 = Storage.MatchSlot5 And Storage.Slot2 <= 99 Then
+           Storage.MatchSlot3 Or Storage.Slot2 = Storage.MatchSlot4 Or Storage.Slot2 = Storage.MatchSlot5 Then
 
             ' Cash is checked before star here too. Each flag is cleared once it is used.
             If Storage.s2SpecialAction1 Then

@@ -333,7 +333,7 @@ Partial Public Class frmGame
 #Region "Animations"
     ''' <summary>
     ''' Floats pbCorrect up one pixel per tick while the counter climbs from 1 to 20. On the
-    ''' following tick it stops the timer, hides the box and moves it down 20 pixels.
+    ''' following tick it stops the timer, hides the box and moves it back down 19 pixels.
     ''' </summary>
     Private Sub CorrectAnimation_Tick(sender As System.Object, e As System.EventArgs) Handles CorrectAnimation.Tick
         ' Static keeps the count between ticks. A second hit during the float does not reset it,
@@ -352,7 +352,7 @@ Partial Public Class frmGame
             ' otherwise end the next float at once.
             x = 1
             pbCorrect.Visible = False
-            pbCorrect.Top += 20
+            pbCorrect.Top += 19
         End If
     End Sub
     ''' <summary>
@@ -368,7 +368,7 @@ Partial Public Class frmGame
             MoneyShotTimer.Stop()
             i = 1
             pbMoneyShot.Visible = False
-            pbMoneyShot.Top += 20
+            pbMoneyShot.Top += 19
         End If
         ' UpdateInfo runs on every tick, including the last, unlike CorrectAnimation_Tick. The
         ' displayed totals are therefore redrawn for the whole float.
@@ -387,7 +387,7 @@ Partial Public Class frmGame
             StarPowerTimer.Stop()
             s = 1
             pbStarPower.Visible = False
-            pbStarPower.Top += 20
+            pbStarPower.Top += 19
         End If
         ' Redraws the totals on every tick, as MoneyShotTimer_Tick does.
         UpdateInfo()
@@ -406,7 +406,7 @@ Partial Public Class frmGame
             ExtraSpin.Stop()
             a = 1
             pbExtraSpin.Visible = False
-            pbExtraSpin.Top += 20
+            pbExtraSpin.Top += 19
         End If
         ' Redraws the totals on every tick, as MoneyShotTimer_Tick does.
         UpdateInfo()

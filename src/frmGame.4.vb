@@ -324,8 +324,8 @@ Partial Public Class frmGame
                 ' only ever sets flags to True and never clears them. A flag set by an earlier
                 ' value therefore stays set after Slot2 changes back to a number.
                 Storage.s2SpecialAction1 = True
-            ' Cases 101 and 102 show the same Star_Box picture, so the flag each one sets is the
-            ' only thing that tells them apart.
+            ' Cases 101 and 102 show the same Star_Box picture and set the same flag, so only the
+            ' stored value tells them apart.
             Case 101
                 Slot_2.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot2 = 101
@@ -334,9 +334,8 @@ Partial Public Class frmGame
             Case 102
                 Slot_2.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot2 = 102
-                ' Value 102 sets s1SpecialAction2 rather than an s2 flag, so it triggers a
-                ' different action from 101 even though the picture is the same.
-                Storage.s1SpecialAction2 = True
+                ' Value 102 sets the same s2 flag as 101, so it triggers the same star action.
+                Storage.s2SpecialAction2 = True
         End Select
     End Sub
 

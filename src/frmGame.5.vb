@@ -327,12 +327,12 @@ Partial Public Class frmGame
                 Me.Slot_3.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot3 = 101
                 Storage.s3SpecialAction2 = True
-            ' Index 102 shows the same Star_Box picture as 101, so the two can be told apart only
-            ' by the stored index and the flag each one raises, never by the image.
+            ' Index 102 shows the same Star_Box picture as 101, and it raises the same flag, so the
+            ' two can be told apart only by the stored index, never by the image.
             Case 102
                 Me.Slot_3.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot3 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s3SpecialAction2 = True
         End Select
     End Sub
 

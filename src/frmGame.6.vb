@@ -332,7 +332,7 @@ Partial Public Class frmGame
             Case 102
                 Slot_4.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot4 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s4SpecialAction2 = True
         End Select
     End Sub
 #End Region

@@ -325,17 +325,16 @@ Partial Public Class frmGame
                 ' stays True after the slot later shows an ordinary number.
                 Storage.s5SpecialAction1 = True
             Case 101
-                ' 101 and 102 use the same Star_Box image, so the player sees no difference
-                ' between them. Only the flag each one sets tells them apart.
+                ' 101 and 102 use the same Star_Box image, and the same flag, so the player sees
+                ' no difference between them. Only Storage.Slot5 tells them apart.
                 Slot_5.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot5 = 101
                 Storage.s5SpecialAction2 = True
             Case 102
-                ' Unlike 101, this Case sets a flag with the s1 prefix rather than s5, though the
-                ' image is the same.
+                ' Like 101, this Case sets the s5 flag, and the image is the same.
                 Slot_5.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot5 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s5SpecialAction2 = True
         End Select
 
     End Sub

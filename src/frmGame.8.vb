@@ -332,7 +332,7 @@ Partial Public Class frmGame
             Case 102
                 Slot_6.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot6 = 102
-                Storage.s1SpecialAction2 = True
+                Storage.s6SpecialAction2 = True
         End Select
     End Sub
 

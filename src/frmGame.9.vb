@@ -339,7 +339,7 @@ Partial Public Class frmGame
             Case 101
                 Slot_7.BackgroundImage = My.Resources.Resources.Star_Box
                 Me.Storage.Slot7 = 102
-                Me.Storage.s1SpecialAction2 = True
+                Me.Storage.s7SpecialAction2 = True
         End Select
 
     End Sub

@@ -100,6 +100,30 @@ Public Class BoardTests
         Assert.Equal(75, Game.Spins)
         Assert.True(Game.Lock17)
         Assert.False(Game.s18SpecialAction2)
+        Game.Slot2 = 100
+        Game.s2SpecialAction1 = True
+        Game.MatchSlot1 = 1
+        Game.MatchSlot2 = 2
+        Game.MatchSlot3 = 3
+        Game.MatchSlot4 = 4
+        Game.MatchSlot5 = 100
+        Click(board.Slot_2)
+        Assert.Equal(5000, Game.Score)
+    End Sub
+
+    <Fact>
+    Public Sub AStarStoredAs102RaisesTheFlagOfItsOwnSquare()
+        Dim board = Deal()
+        For square = 1 To 25
+            CallByName(Game, "Slot" & square, CallType.Let, If(square = 1, 5, 102))
+            CallByName(Game, "s" & square & "SpecialAction2", CallType.Let, False)
+        Next
+        Game.Load = True
+        board.UpdateInfo()
+        Assert.False(Game.s1SpecialAction2)
+        For square = 2 To 25
+            Assert.True(CBool(CallByName(Game, "s" & square & "SpecialAction2", CallType.Get)), "square " & square)
+        Next
     End Sub
 
     <Fact>

@@ -61,6 +61,7 @@ Public Class MenuTests
             Game.Slot5 = 42
             Game.MatchSlot3 = 99
             Game.Lock8 = True
+            Storage.bolHasSpecial = False
             Forms.frm_Main_Menu.Show()
             Click(Forms.frm_Main_Menu.btnSaveGame)
             Assert.Contains("<Score>1234</Score>", File.ReadAllText("Slingo.wot"))
@@ -83,6 +84,7 @@ Public Class MenuTests
             Assert.Equal("1234", board.tbScore.Text)
             Assert.Equal("7", board.tbSpins.Text)
             Assert.False(board.Slot_8.Enabled)
+            Assert.False(Storage.bolHasSpecial)
         Finally
             Environment.CurrentDirectory = before
         End Try
