@@ -63,7 +63,7 @@ Public Class Credits
 
 
     ' Prevents the textbox caret from showing
-    Public Sub tbScore_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbCreditsList.GotFocus
+    Public Sub tbCreditsList_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbCreditsList.GotFocus
         ' Replaces the I-beam pointer so the box does not look editable.
         tbCreditsList.Cursor = Cursors.Default
         HideCaret(tbCreditsList.Handle)

@@ -7,7 +7,7 @@ Public Class Play_Again
         ' between.
         frmGame.Close()
         Storage.OldGame = False
-        frmGame.Show()  ''< then show
+        frmGame.Show()
         Me.Close()
     End Sub
 

@@ -4,23 +4,7 @@ Imports System.Media
 Partial Public Class frmGame
     Inherits System.Windows.Forms.Form
 
-    'This Subroutine handles the recieving of the arrow from the slot machine.
-    ' If the arrow is equal to a set value, then all values are set ot that number
-    ' until the case number = that number. THe number is represented by the value
-    ' of slot12. Setting the case numbers to greater than it does not work because
-    ' for some reason the program will skip setting UA (the variable between all slots)
-    ' to the new value. Then it will enter infinite loop but because the program is
-    ' multithreading and togging on a timer it will not stop programs from running.
-    ' 
-    ' If you wish to add more special images then make sure the slots value is equal
-    ' to the last normal case. Make sure that the special image is the following case.
-    ' The special image case MUST include a change to Storage.slot(x) to the next number
-    ' of that special images index. For example if you want small box then make the above case
-    ' number @ slot 12 and change the slot to slot 13. Then make the case for the special image
-    ' that is slot 13 and change to the next slot number.
-    ' The final special image Have it cause the next slot to be number 2.
     Public Sub LoadSlot12()
-        Dim UA As Integer
         ' Only values 1 through 102 match a branch. For 0, a negative value or anything above 102,
         ' no branch runs: the picture box keeps whatever image it had before and no bonus flag is
         ' set.

@@ -1,4 +1,3 @@
-Imports Masters_of_Slingo.PublicVariables
 Imports System.Xml.Serialization
 
 Partial Public Class frmGame
@@ -6,9 +5,9 @@ Partial Public Class frmGame
 
     'Keyboard Shortcuts
     Private Sub frmGame_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        ' Key value 27 is Escape. It ends play the same way as a win or loss, by disabling the
-        ' board and offering a replay.
-        If e.KeyValue = 27 Then
+        ' Escape ends play the same way as a win or loss, by disabling the board and offering a
+        ' replay.
+        If e.KeyCode = Keys.Escape Then
             DisableButtons()
             Play_Again.Show()
         End If
@@ -292,11 +291,11 @@ Partial Public Class frmGame
     ''' This redraws the five reel numbers already held in Storage without drawing new ones.
     ''' </summary>
     Public Sub LoadMatchSlots()
-        Call LoadMatchMatchSlot1()
-        Call LoadMatchMatchSlot2()
-        Call LoadMatchMatchSlot3()
-        Call LoadMatchMatchSlot4()
-        Call LoadMatchMatchSlot5()
+        Call LoadMatchSlot1()
+        Call LoadMatchSlot2()
+        Call LoadMatchSlot3()
+        Call LoadMatchSlot4()
+        Call LoadMatchSlot5()
     End Sub
 
     'Load Board - Storing Board Values In Memory
@@ -538,7 +537,7 @@ Partial Public Class frmGame
         End If
     End Sub
 
-    'Selecting an Image
+    'Spin
     Private Sub btnSpin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpin.Click
         ' CheckLose must run first because Pass is only set there. With Spins at 1 the spin goes
         ' ahead and leaves 0, and the next click ends the game.
@@ -566,23 +565,18 @@ Partial Public Class frmGame
 
         ' NRand.Next excludes its upper bound, so each reel draws from 1 to 101 inclusive. The
         ' five reels are drawn independently, so two reels can show the same number.
-        MatchRanNum1 = NRand.Next(1, 102)
-        Storage.MatchSlot1 = MatchRanNum1
-        MatchRanNum2 = NRand.Next(1, 102)
-        Storage.MatchSlot2 = MatchRanNum2
-        MatchRanNum3 = NRand.Next(1, 102)
-        Storage.MatchSlot3 = MatchRanNum3
-        MatchRanNum4 = NRand.Next(1, 102)
-        Storage.MatchSlot4 = MatchRanNum4
-        MatchRanNum5 = NRand.Next(1, 102)
-        Storage.MatchSlot5 = MatchRanNum5
+        Storage.MatchSlot1 = NRand.Next(1, 102)
+        Storage.MatchSlot2 = NRand.Next(1, 102)
+        Storage.MatchSlot3 = NRand.Next(1, 102)
+        Storage.MatchSlot4 = NRand.Next(1, 102)
+        Storage.MatchSlot5 = NRand.Next(1, 102)
 
         'PictureBox Match
-        LoadMatchMatchSlot1()
-        LoadMatchMatchSlot2()
-        LoadMatchMatchSlot3()
-        LoadMatchMatchSlot4()
-        LoadMatchMatchSlot5()
+        LoadMatchSlot1()
+        LoadMatchSlot2()
+        LoadMatchSlot3()
+        LoadMatchSlot4()
+        LoadMatchSlot5()
 
     End Sub
 

@@ -8,8 +8,6 @@ Partial Public Class frmGame
     ''' NullReferenceException.
     ''' </summary>
     Public Sub LoadSlot24()
-        Dim ua As Integer
-
         ' Only whole values from 1 to 102 match a case. Zero, negative values and values above
         ' 102 fall through the Select with no Case Else, so the picture already on Slot_24
         ' stays, Slot24 keeps its value and no flag is set.

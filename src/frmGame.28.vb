@@ -7,7 +7,7 @@ Partial Public Class frmGame
     ''' no number, so it has to be called again whenever the stored value changes, because the
     ''' picture box does not follow Storage on its own.
     ''' </summary>
-    Public Sub LoadMatchMatchSlot1()
+    Public Sub LoadMatchSlot1()
         ' Only the values 1 to 102 are matched. There is no Case Else, so 0, a negative number or
         ' anything above 102 sets no image. Nothing is thrown, no default picture appears, and the
         ' picture box keeps whatever it showed before, which may belong to an earlier value.

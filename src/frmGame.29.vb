@@ -8,7 +8,7 @@ Partial Public Class frmGame
     ''' Call it again whenever matchSlot2 changes, because the picture box does not follow the
     ''' stored value by itself.
     ''' </summary>
-    Public Sub LoadMatchMatchSlot2()
+    Public Sub LoadMatchSlot2()
         ' Any value outside 1 to 102, such as 0, a negative number or 103, matches no case. The
         ' slot then keeps whatever picture it had before, and nothing is written back. A caller
         ' that wants an empty slot has to clear BackgroundImage itself.

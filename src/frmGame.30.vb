@@ -8,7 +8,7 @@ Partial Public Class frmGame
     ''' needs its own Case here and an image resource, or the slot will keep showing the old
     ''' picture.
     ''' </summary>
-    Public Sub LoadMatchMatchSlot3()
+    Public Sub LoadMatchSlot3()
         ' The value is read once when the Select starts. The assignments inside a Case do not make
         ' another branch run.
         Select Case Storage.MatchSlot3

@@ -6,7 +6,7 @@ Partial Public Class frmGame
     ''' Storage must be set before this is called. If it is Nothing, reading MatchSlot4 throws a
     ''' NullReferenceException before any picture changes.
     ''' </summary>
-    Public Sub LoadMatchMatchSlot4()
+    Public Sub LoadMatchSlot4()
 
         ' Only the values 1 through 102 have a Case. Anything else, such as zero, a negative
         ' number or a value above 102, matches no Case and there is no Case Else. In that case the

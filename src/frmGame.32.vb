@@ -8,7 +8,7 @@ Partial Public Class frmGame
     ''' the matching numbered image, 100 shows the money box and 101 or 102 show the star box. Any
     ''' value outside 1 to 102 matches no case, so the picture keeps whatever image it had before.
     ''' </summary>
-    Public Sub LoadMatchMatchSlot5()
+    Public Sub LoadMatchSlot5()
 
         ' The case label is the stored value minus one. For example, a stored 37 falls into Case
         ' 36 and shows num_37. Each branch writes back the same value it matched, so

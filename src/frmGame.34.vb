@@ -14,16 +14,16 @@ Partial Public Class frmGame
             ' below.
             If Storage.s17SpecialAction1 Then
                 Storage.s17SpecialAction1 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
                 Storage.Score += 2500
                 MoneyShotTimer.Start()
             ElseIf Storage.s17SpecialAction2 Then
                 Storage.s17SpecialAction2 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Star_Power1, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Star_Power1, AudioPlayMode.Background)
                 Storage.Spins += 25
                 StarPowerTimer.Start()
             Else
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Correct_click, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Correct_click, AudioPlayMode.Background)
                 CorrectAnimation.Start()
                 Storage.Score += 50
                 If Storage.Bonus = True Then
@@ -37,7 +37,7 @@ Partial Public Class frmGame
             ' square.
             Storage.Lock17 = True
             Slot_17.Enabled = False
-            Slot_17.BackgroundImage = My.Resources.Resources.Completed_Box
+            Slot_17.BackgroundImage = My.Resources.Completed_Box
             Storage.BeatBoard += 1
             UpdateInfo()
         Else
@@ -55,16 +55,16 @@ Partial Public Class frmGame
         If Storage.Slot18 = Storage.MatchSlot1 Or Storage.Slot18 = Storage.MatchSlot2 Or Storage.Slot18 = Storage.MatchSlot3 Or Storage.Slot18 = Storage.MatchSlot4 Or Storage.Slot18 = Storage.MatchSlot5 Then
             If Storage.s18SpecialAction1 Then
                 Storage.s18SpecialAction1 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
                 Storage.Score += 2500
                 MoneyShotTimer.Start()
             ElseIf Storage.s18SpecialAction2 Then
                 Storage.s18SpecialAction2 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Star_Power1, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Star_Power1, AudioPlayMode.Background)
                 Storage.Spins += 25
                 StarPowerTimer.Start()
             Else
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Correct_click, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Correct_click, AudioPlayMode.Background)
                 CorrectAnimation.Start()
                 Storage.Score += 50
                 If Storage.Bonus = True Then
@@ -75,7 +75,7 @@ Partial Public Class frmGame
             End If
             Storage.Lock18 = True
             Slot_18.Enabled = False
-            Slot_18.BackgroundImage = My.Resources.Resources.Completed_Box
+            Slot_18.BackgroundImage = My.Resources.Completed_Box
             Storage.BeatBoard += 1
             UpdateInfo()
         Else
@@ -90,16 +90,16 @@ Partial Public Class frmGame
         If Storage.Slot19 = Storage.MatchSlot1 Or Storage.Slot19 = Storage.MatchSlot2 Or Storage.Slot19 = Storage.MatchSlot3 Or Storage.Slot19 = Storage.MatchSlot4 Or Storage.Slot19 = Storage.MatchSlot5 Then
             If Storage.s19SpecialAction1 Then
                 Storage.s19SpecialAction1 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
                 Storage.Score += 2500
                 MoneyShotTimer.Start()
             ElseIf Storage.s19SpecialAction2 Then
                 Storage.s19SpecialAction2 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Star_Power1, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Star_Power1, AudioPlayMode.Background)
                 Storage.Spins += 25
                 StarPowerTimer.Start()
             Else
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Correct_click, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Correct_click, AudioPlayMode.Background)
                 CorrectAnimation.Start()
                 Storage.Score += 50
                 If Storage.Bonus = True Then
@@ -110,7 +110,7 @@ Partial Public Class frmGame
             End If
             Storage.Lock19 = True
             Slot_19.Enabled = False
-            Slot_19.BackgroundImage = My.Resources.Resources.Completed_Box
+            Slot_19.BackgroundImage = My.Resources.Completed_Box
             Storage.BeatBoard += 1
             UpdateInfo()
         Else
@@ -125,16 +125,16 @@ Partial Public Class frmGame
         If Storage.Slot20 = Storage.MatchSlot1 Or Storage.Slot20 = Storage.MatchSlot2 Or Storage.Slot20 = Storage.MatchSlot3 Or Storage.Slot20 = Storage.MatchSlot4 Or Storage.Slot20 = Storage.MatchSlot5 Then
             If Storage.s20SpecialAction1 Then
                 Storage.s20SpecialAction1 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
                 Storage.Score += 2500
                 MoneyShotTimer.Start()
             ElseIf Storage.s20SpecialAction2 Then
                 Storage.s20SpecialAction2 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Star_Power1, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Star_Power1, AudioPlayMode.Background)
                 Storage.Spins += 25
                 StarPowerTimer.Start()
             Else
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Correct_click, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Correct_click, AudioPlayMode.Background)
                 CorrectAnimation.Start()
                 Storage.Score += 50
                 If Storage.Bonus = True Then
@@ -145,7 +145,7 @@ Partial Public Class frmGame
             End If
             Storage.Lock20 = True
             Slot_20.Enabled = False
-            Slot_20.BackgroundImage = My.Resources.Resources.Completed_Box
+            Slot_20.BackgroundImage = My.Resources.Completed_Box
             Storage.BeatBoard += 1
             UpdateInfo()
         Else
@@ -160,16 +160,16 @@ Partial Public Class frmGame
         If Storage.Slot21 = Storage.MatchSlot1 Or Storage.Slot21 = Storage.MatchSlot2 Or Storage.Slot21 = Storage.MatchSlot3 Or Storage.Slot21 = Storage.MatchSlot4 Or Storage.Slot21 = Storage.MatchSlot5 Then
             If Storage.s21SpecialAction1 Then
                 Storage.s21SpecialAction1 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
                 Storage.Score += 2500
                 MoneyShotTimer.Start()
             ElseIf Storage.s21SpecialAction2 Then
                 Storage.s21SpecialAction2 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Star_Power1, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Star_Power1, AudioPlayMode.Background)
                 Storage.Spins += 25
                 StarPowerTimer.Start()
             Else
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Correct_click, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Correct_click, AudioPlayMode.Background)
                 CorrectAnimation.Start()
                 Storage.Score += 50
                 If Storage.Bonus = True Then
@@ -180,7 +180,7 @@ Partial Public Class frmGame
             End If
             Storage.Lock21 = True
             Slot_21.Enabled = False
-            Slot_21.BackgroundImage = My.Resources.Resources.Completed_Box
+            Slot_21.BackgroundImage = My.Resources.Completed_Box
             Storage.BeatBoard += 1
             UpdateInfo()
         Else
@@ -195,16 +195,16 @@ Partial Public Class frmGame
         If Storage.Slot22 = Storage.MatchSlot1 Or Storage.Slot22 = Storage.MatchSlot2 Or Storage.Slot22 = Storage.MatchSlot3 Or Storage.Slot22 = Storage.MatchSlot4 Or Storage.Slot22 = Storage.MatchSlot5 Then
             If Storage.s22SpecialAction1 Then
                 Storage.s22SpecialAction1 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
                 Storage.Score += 2500
                 MoneyShotTimer.Start()
             ElseIf Storage.s22SpecialAction2 Then
                 Storage.s22SpecialAction2 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Star_Power1, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Star_Power1, AudioPlayMode.Background)
                 Storage.Spins += 25
                 StarPowerTimer.Start()
             Else
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Correct_click, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Correct_click, AudioPlayMode.Background)
                 CorrectAnimation.Start()
                 Storage.Score += 50
                 If Storage.Bonus = True Then
@@ -215,7 +215,7 @@ Partial Public Class frmGame
             End If
             Storage.Lock22 = True
             Slot_22.Enabled = False
-            Slot_22.BackgroundImage = My.Resources.Resources.Completed_Box
+            Slot_22.BackgroundImage = My.Resources.Completed_Box
             Storage.BeatBoard += 1
             UpdateInfo()
         Else
@@ -230,16 +230,16 @@ Partial Public Class frmGame
         If Storage.Slot23 = Storage.MatchSlot1 Or Storage.Slot23 = Storage.MatchSlot2 Or Storage.Slot23 = Storage.MatchSlot3 Or Storage.Slot23 = Storage.MatchSlot4 Or Storage.Slot23 = Storage.MatchSlot5 Then
             If Storage.s23SpecialAction1 Then
                 Storage.s23SpecialAction1 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
                 Storage.Score += 2500
                 MoneyShotTimer.Start()
             ElseIf Storage.s23SpecialAction2 Then
                 Storage.s23SpecialAction2 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Star_Power1, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Star_Power1, AudioPlayMode.Background)
                 Storage.Spins += 25
                 StarPowerTimer.Start()
             Else
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Correct_click, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Correct_click, AudioPlayMode.Background)
                 CorrectAnimation.Start()
                 Storage.Score += 50
                 If Storage.Bonus = True Then
@@ -250,7 +250,7 @@ Partial Public Class frmGame
             End If
             Storage.Lock23 = True
             Slot_23.Enabled = False
-            Slot_23.BackgroundImage = My.Resources.Resources.Completed_Box
+            Slot_23.BackgroundImage = My.Resources.Completed_Box
             Storage.BeatBoard += 1
             UpdateInfo()
         Else
@@ -265,16 +265,16 @@ Partial Public Class frmGame
         If Storage.Slot24 = Storage.MatchSlot1 Or Storage.Slot24 = Storage.MatchSlot2 Or Storage.Slot24 = Storage.MatchSlot3 Or Storage.Slot24 = Storage.MatchSlot4 Or Storage.Slot24 = Storage.MatchSlot5 Then
             If Storage.s24SpecialAction1 Then
                 Storage.s24SpecialAction1 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
                 Storage.Score += 2500
                 MoneyShotTimer.Start()
             ElseIf Storage.s24SpecialAction2 Then
                 Storage.s24SpecialAction2 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Star_Power1, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Star_Power1, AudioPlayMode.Background)
                 Storage.Spins += 25
                 StarPowerTimer.Start()
             Else
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Correct_click, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Correct_click, AudioPlayMode.Background)
                 CorrectAnimation.Start()
                 Storage.Score += 50
                 If Storage.Bonus = True Then
@@ -285,7 +285,7 @@ Partial Public Class frmGame
             End If
             Storage.Lock24 = True
             Slot_24.Enabled = False
-            Slot_24.BackgroundImage = My.Resources.Resources.Completed_Box
+            Slot_24.BackgroundImage = My.Resources.Completed_Box
             Storage.BeatBoard += 1
             UpdateInfo()
         Else
@@ -300,16 +300,16 @@ Partial Public Class frmGame
         If Storage.Slot25 = Storage.MatchSlot1 Or Storage.Slot25 = Storage.MatchSlot2 Or Storage.Slot25 = Storage.MatchSlot3 Or Storage.Slot25 = Storage.MatchSlot4 Or Storage.Slot25 = Storage.MatchSlot5 Then
             If Storage.s25SpecialAction1 Then
                 Storage.s25SpecialAction1 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Money_Shot_SoundFX, AudioPlayMode.Background)
                 Storage.Score += 2500
                 MoneyShotTimer.Start()
             ElseIf Storage.s25SpecialAction2 Then
                 Storage.s25SpecialAction2 = False
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Star_Power1, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Star_Power1, AudioPlayMode.Background)
                 Storage.Spins += 25
                 StarPowerTimer.Start()
             Else
-                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Resources.Correct_click, AudioPlayMode.Background)
+                If Storage.SoundFX = True Then My.Computer.Audio.Play(My.Resources.Correct_click, AudioPlayMode.Background)
                 CorrectAnimation.Start()
                 Storage.Score += 50
                 If Storage.Bonus = True Then
@@ -320,7 +320,7 @@ Partial Public Class frmGame
             End If
             Storage.Lock25 = True
             Slot_25.Enabled = False
-            Slot_25.BackgroundImage = My.Resources.Resources.Completed_Box
+            Slot_25.BackgroundImage = My.Resources.Completed_Box
             Storage.BeatBoard += 1
             UpdateInfo()
         Else
@@ -339,9 +339,9 @@ Partial Public Class frmGame
         ' Static keeps the count between ticks. A second hit during the float does not reset it,
         ' because Start on a running timer leaves it running, so the current float just carries
         ' on.
-        Static x As Integer = 1
-        If x < 20 Then
-            x += 1
+        Static steps As Integer = 1
+        If steps < 20 Then
+            steps += 1
             pbCorrect.Top -= 1
             ' Visible is set on every tick, so the box appears on the first tick without the click
             ' handler showing it.
@@ -350,7 +350,7 @@ Partial Public Class frmGame
             CorrectAnimation.Stop()
             ' The count is reset here because a Static value outlives the stopped timer and would
             ' otherwise end the next float at once.
-            x = 1
+            steps = 1
             pbCorrect.Visible = False
             pbCorrect.Top += 19
         End If
@@ -359,14 +359,14 @@ Partial Public Class frmGame
     ''' Same float as CorrectAnimation_Tick, for the money shot pop-up.
     ''' </summary>
     Private Sub MoneyShotTimer_Tick(sender As System.Object, e As System.EventArgs) Handles MoneyShotTimer.Tick
-        Static i As Integer = 1
-        If i < 20 Then
-            i += 1
+        Static steps As Integer = 1
+        If steps < 20 Then
+            steps += 1
             pbMoneyShot.Top -= 1
             pbMoneyShot.Visible = True
         Else
             MoneyShotTimer.Stop()
-            i = 1
+            steps = 1
             pbMoneyShot.Visible = False
             pbMoneyShot.Top += 19
         End If
@@ -378,14 +378,14 @@ Partial Public Class frmGame
     ''' Same float as CorrectAnimation_Tick, for the star power pop-up.
     ''' </summary>
     Private Sub StarPowerTimer_Tick(sender As System.Object, e As System.EventArgs) Handles StarPowerTimer.Tick
-        Static s As Integer = 1
-        If s < 20 Then
-            s += 1
+        Static steps As Integer = 1
+        If steps < 20 Then
+            steps += 1
             pbStarPower.Top -= 1
             pbStarPower.Visible = True
         Else
             StarPowerTimer.Stop()
-            s = 1
+            steps = 1
             pbStarPower.Visible = False
             pbStarPower.Top += 19
         End If
@@ -397,14 +397,14 @@ Partial Public Class frmGame
     ''' Bonus on.
     ''' </summary>
     Private Sub ExtraSpin_Tick(sender As System.Object, e As System.EventArgs) Handles ExtraSpin.Tick
-        Static a As Integer = 1
-        If a < 20 Then
-            a += 1
+        Static steps As Integer = 1
+        If steps < 20 Then
+            steps += 1
             pbExtraSpin.Top -= 1
             pbExtraSpin.Visible = True
         Else
             ExtraSpin.Stop()
-            a = 1
+            steps = 1
             pbExtraSpin.Visible = False
             pbExtraSpin.Top += 19
         End If

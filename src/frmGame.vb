@@ -50,16 +50,7 @@ Partial Public Class frmGame
     Dim RanNum24 As Integer = Rand.Next(1, 102)
     Dim RanNum25 As Integer = Rand.Next(1, 102)
 
-    ''' <summary>
-    ''' These stay 0 until assigned, a value no grid draw can hold.
-    ''' </summary>
-    Dim MatchRanNum1 As Integer
-    Dim MatchRanNum2 As Integer
-    Dim MatchRanNum3 As Integer
-    Dim MatchRanNum4 As Integer
-    Dim MatchRanNum5 As Integer
     Dim SpinAnim As Integer = 20
-    Dim Raise As Integer = 1
     Dim ticker As Integer = 30
     Dim Pass As Boolean
 

@@ -133,7 +133,7 @@ Public Class frm_Main_Menu
         End Select
     End Sub
 
-    Private Sub btnMainMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnNewGame.Click
+    Private Sub btnNewGame_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnNewGame.Click
 
         ' Both the empty name and the placeholder text are refused.
         If tbMainPlayerName.Text = "" Or tbMainPlayerName.Text = "Enter Name" Then
@@ -165,7 +165,8 @@ Public Class frm_Main_Menu
         ' The relative path resolves against the current working directory. FileMode.Open throws
         ' if the file does not exist, and the exception leaves this handler.
         Dim file As New FileStream("Slingo.wot", FileMode.Open)
-        Dim loadedStorage As Storage = reader.Deserialize(file)
+        ' Storage's setters write its Shared fields, so reading the file fills the game in play.
+        reader.Deserialize(file)
         file.Close()
         gameStorage.Load = True
 
@@ -175,15 +176,14 @@ Public Class frm_Main_Menu
     End Sub
 
     Private Sub btnSaveGame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveGame.Click
-        Dim wrStorage As New Storage
         ' XmlSerializer needs Storage to be public with a public parameterless constructor. Only
         ' its public read/write members are written.
-        Dim x As XmlSerializer = New XmlSerializer(GetType(Storage))
+        Dim writer As New XmlSerializer(GetType(Storage))
         ' StreamWriter creates Slingo.wot, or overwrites an existing one, in the current working
         ' directory.
-        Dim w As StreamWriter = New StreamWriter("Slingo.wot")
-        x.Serialize(w, wrStorage)
-        w.Close()
+        Dim file As New StreamWriter("Slingo.wot")
+        writer.Serialize(file, New Storage)
+        file.Close()
         gameStorage.Load = True
 
         frmGame.Show()
