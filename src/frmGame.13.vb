@@ -2,8 +2,6 @@ Imports System.Drawing.Imaging
 Partial Public Class frmGame
     Inherits System.Windows.Forms.Form
 
-#Region "vars"
-#End Region
 
     ''' <summary>
     ''' Sets the picture for cell 11 from Storage.Slot11. Values 1 to 99 show the matching number

@@ -3,7 +3,6 @@ Partial Public Class frmGame
 
     'All loading functions for the slots in order to set the slot numbers
 
-#Region "Bank Slots 1 thru 20 - Main Function"
 
 
     ''' <summary>
@@ -339,5 +338,4 @@ Partial Public Class frmGame
                 Storage.s15SpecialAction2 = True
         End Select
     End Sub
-#End Region
 End Class

@@ -14,8 +14,8 @@ Partial Public Class frmGame
     ''' them between rounds has to happen outside this method.
     ''' </summary>
     Public Sub LoadSlot20()
-        ' Each Case ends at its own Exit Select, and Visual Basic never falls through to the next
-        ' Case. So exactly one branch runs for any value, and at most one flag is set per call.
+        ' Visual Basic never falls through to the next Case, so exactly one branch runs for any
+        ' value, and at most one flag is set per call.
         Select Case Storage.Slot20
 
             ' The number cases map the value n to the resource num_ plus n padded to two digits.
@@ -26,417 +26,318 @@ Partial Public Class frmGame
             Case 1
                 Me.Slot_20.BackgroundImage = My.Resources.num_01
                 Storage.Slot20 = 1
-                Exit Select
             Case 2
                 Me.Slot_20.BackgroundImage = My.Resources.num_02
                 Storage.Slot20 = 2
-                Exit Select
             Case 3
                 Me.Slot_20.BackgroundImage = My.Resources.num_03
                 Storage.Slot20 = 3
-                Exit Select
             Case 4
                 Me.Slot_20.BackgroundImage = My.Resources.num_04
                 Storage.Slot20 = 4
-                Exit Select
             Case 5
                 Me.Slot_20.BackgroundImage = My.Resources.num_05
                 Storage.Slot20 = 5
-                Exit Select
             Case 6
                 Me.Slot_20.BackgroundImage = My.Resources.num_06
                 Storage.Slot20 = 6
-                Exit Select
             Case 7
                 Me.Slot_20.BackgroundImage = My.Resources.num_07
                 Storage.Slot20 = 7
-                Exit Select
             Case 8
                 Me.Slot_20.BackgroundImage = My.Resources.num_08
                 Storage.Slot20 = 8
-                Exit Select
             Case 9
                 Me.Slot_20.BackgroundImage = My.Resources.num_09
                 Storage.Slot20 = 9
-                Exit Select
             Case 10
                 Me.Slot_20.BackgroundImage = My.Resources.num_10
                 Storage.Slot20 = 10
-                Exit Select
             Case 11
                 Me.Slot_20.BackgroundImage = My.Resources.num_11
                 Storage.Slot20 = 11
 
-                Exit Select
             Case 12
                 Me.Slot_20.BackgroundImage = My.Resources.num_12
                 Storage.Slot20 = 12
-                Exit Select
             Case 13
                 Me.Slot_20.BackgroundImage = My.Resources.num_13
                 Storage.Slot20 = 13
-                Exit Select
             Case 14
                 Me.Slot_20.BackgroundImage = My.Resources.num_14
                 Storage.Slot20 = 14
-                Exit Select
             Case 15
                 Me.Slot_20.BackgroundImage = My.Resources.num_15
                 Storage.Slot20 = 15
-                Exit Select
             Case 16
                 Me.Slot_20.BackgroundImage = My.Resources.num_16
                 Storage.Slot20 = 16
-                Exit Select
             Case 17
                 Me.Slot_20.BackgroundImage = My.Resources.num_17
                 Storage.Slot20 = 17
-                Exit Select
             Case 18
                 Me.Slot_20.BackgroundImage = My.Resources.num_18
                 Storage.Slot20 = 18
-                Exit Select
             Case 19
                 Me.Slot_20.BackgroundImage = My.Resources.num_19
                 Storage.Slot20 = 19
-                Exit Select
 
             Case 20
                 Me.Slot_20.BackgroundImage = My.Resources.num_20
                 Storage.Slot20 = 20
-                Exit Select
             Case 21
                 Me.Slot_20.BackgroundImage = My.Resources.num_21
                 Storage.Slot20 = 21
-                Exit Select
             Case 22
                 Me.Slot_20.BackgroundImage = My.Resources.num_22
                 Storage.Slot20 = 22
-                Exit Select
             Case 23
                 Me.Slot_20.BackgroundImage = My.Resources.num_23
                 Storage.Slot20 = 23
-                Exit Select
             Case 24
                 Me.Slot_20.BackgroundImage = My.Resources.num_24
                 Storage.Slot20 = 24
-                Exit Select
             Case 25
                 Me.Slot_20.BackgroundImage = My.Resources.num_25
                 Storage.Slot20 = 25
-                Exit Select
 
             Case 26
                 Me.Slot_20.BackgroundImage = My.Resources.num_26
                 Storage.Slot20 = 26
-                Exit Select
             Case 27
                 Me.Slot_20.BackgroundImage = My.Resources.num_27
                 Storage.Slot20 = 27
-                Exit Select
             Case 28
                 Me.Slot_20.BackgroundImage = My.Resources.num_28
                 Storage.Slot20 = 28
-                Exit Select
             Case 29
                 Me.Slot_20.BackgroundImage = My.Resources.num_29
                 Storage.Slot20 = 29
-                Exit Select
             Case 30
                 Me.Slot_20.BackgroundImage = My.Resources.num_30
                 Storage.Slot20 = 30
-                Exit Select
             Case 31
                 Me.Slot_20.BackgroundImage = My.Resources.num_31
                 Storage.Slot20 = 31
-                Exit Select
             Case 32
                 Me.Slot_20.BackgroundImage = My.Resources.num_32
                 Storage.Slot20 = 32
-                Exit Select
 
             Case 33
                 Me.Slot_20.BackgroundImage = My.Resources.num_33
                 Storage.Slot20 = 33
-                Exit Select
             Case 34
                 Me.Slot_20.BackgroundImage = My.Resources.num_34
                 Storage.Slot20 = 34
-                Exit Select
             Case 35
                 Me.Slot_20.BackgroundImage = My.Resources.num_35
                 Storage.Slot20 = 35
-                Exit Select
             Case 36
                 Me.Slot_20.BackgroundImage = My.Resources.num_36
                 Storage.Slot20 = 36
-                Exit Select
             Case 37
                 Me.Slot_20.BackgroundImage = My.Resources.num_37
                 Storage.Slot20 = 37
-                Exit Select
             Case 38
                 Me.Slot_20.BackgroundImage = My.Resources.num_38
                 Storage.Slot20 = 38
-                Exit Select
 
             Case 39
                 Me.Slot_20.BackgroundImage = My.Resources.num_39
                 Storage.Slot20 = 39
-                Exit Select
             Case 40
                 Me.Slot_20.BackgroundImage = My.Resources.num_40
                 Storage.Slot20 = 40
-                Exit Select
 
             Case 41
                 Me.Slot_20.BackgroundImage = My.Resources.num_41
                 Storage.Slot20 = 41
-                Exit Select
             Case 42
                 Me.Slot_20.BackgroundImage = My.Resources.num_42
                 Storage.Slot20 = 42
-                Exit Select
             Case 43
                 Me.Slot_20.BackgroundImage = My.Resources.num_43
                 Storage.Slot20 = 43
-                Exit Select
             Case 44
                 Me.Slot_20.BackgroundImage = My.Resources.num_44
                 Storage.Slot20 = 44
-                Exit Select
             Case 45
                 Me.Slot_20.BackgroundImage = My.Resources.num_45
                 Storage.Slot20 = 45
-                Exit Select
 
 
             Case 46
                 Me.Slot_20.BackgroundImage = My.Resources.num_46
                 Storage.Slot20 = 46
-                Exit Select
             Case 47
                 Me.Slot_20.BackgroundImage = My.Resources.num_47
                 Storage.Slot20 = 47
-                Exit Select
             Case 48
                 Me.Slot_20.BackgroundImage = My.Resources.num_48
                 Storage.Slot20 = 48
-                Exit Select
             Case 49
                 Me.Slot_20.BackgroundImage = My.Resources.num_49
                 Storage.Slot20 = 49
-                Exit Select
             Case 50
                 Me.Slot_20.BackgroundImage = My.Resources.num_50
                 Storage.Slot20 = 50
-                Exit Select
             Case 51
                 Me.Slot_20.BackgroundImage = My.Resources.num_51
                 Storage.Slot20 = 51
-                Exit Select
             Case 52
                 Me.Slot_20.BackgroundImage = My.Resources.num_52
                 Storage.Slot20 = 52
-                Exit Select
             Case 53
                 Me.Slot_20.BackgroundImage = My.Resources.num_53
                 Storage.Slot20 = 53
-                Exit Select
 
 
             Case 54
                 Me.Slot_20.BackgroundImage = My.Resources.num_54
                 Storage.Slot20 = 54
-                Exit Select
             Case 55
                 Me.Slot_20.BackgroundImage = My.Resources.num_55
                 Storage.Slot20 = 55
-                Exit Select
             Case 56
                 Me.Slot_20.BackgroundImage = My.Resources.num_56
                 Storage.Slot20 = 56
-                Exit Select
             Case 57
                 Me.Slot_20.BackgroundImage = My.Resources.num_57
                 Storage.Slot20 = 57
-                Exit Select
             Case 58
                 Me.Slot_20.BackgroundImage = My.Resources.num_58
                 Storage.Slot20 = 58
-                Exit Select
             Case 59
                 Me.Slot_20.BackgroundImage = My.Resources.num_59
                 Storage.Slot20 = 59
-                Exit Select
 
 
             Case 60
                 Me.Slot_20.BackgroundImage = My.Resources.num_60
                 Storage.Slot20 = 60
-                Exit Select
             Case 61
                 Me.Slot_20.BackgroundImage = My.Resources.num_61
                 Storage.Slot20 = 61
-                Exit Select
             Case 62
                 Me.Slot_20.BackgroundImage = My.Resources.num_62
                 Storage.Slot20 = 62
-                Exit Select
             Case 63
                 Me.Slot_20.BackgroundImage = My.Resources.num_63
                 Storage.Slot20 = 63
-                Exit Select
             Case 64
                 Me.Slot_20.BackgroundImage = My.Resources.num_64
                 Storage.Slot20 = 64
-                Exit Select
             Case 65
                 Me.Slot_20.BackgroundImage = My.Resources.num_65
                 Storage.Slot20 = 65
-                Exit Select
 
             Case 66
                 Me.Slot_20.BackgroundImage = My.Resources.num_66
                 Storage.Slot20 = 66
-                Exit Select
             Case 67
                 Me.Slot_20.BackgroundImage = My.Resources.num_67
                 Storage.Slot20 = 67
-                Exit Select
             Case 68
                 Me.Slot_20.BackgroundImage = My.Resources.num_68
                 Storage.Slot20 = 68
-                Exit Select
             Case 69
                 Me.Slot_20.BackgroundImage = My.Resources.num_69
                 Storage.Slot20 = 69
-                Exit Select
             Case 70
                 Me.Slot_20.BackgroundImage = My.Resources.num_70
                 Storage.Slot20 = 70
-                Exit Select
             Case 71
                 Me.Slot_20.BackgroundImage = My.Resources.num_71
                 Storage.Slot20 = 71
-                Exit Select
 
             Case 72
                 Me.Slot_20.BackgroundImage = My.Resources.num_72
                 Storage.Slot20 = 72
-                Exit Select
             Case 73
                 Me.Slot_20.BackgroundImage = My.Resources.num_73
                 Storage.Slot20 = 73
-                Exit Select
             Case 74
                 Me.Slot_20.BackgroundImage = My.Resources.num_74
                 Storage.Slot20 = 74
-                Exit Select
             Case 75
                 Me.Slot_20.BackgroundImage = My.Resources.num_75
                 Storage.Slot20 = 75
-                Exit Select
             Case 76
                 Me.Slot_20.BackgroundImage = My.Resources.num_76
                 Storage.Slot20 = 76
-                Exit Select
             Case 77
                 Me.Slot_20.BackgroundImage = My.Resources.num_77
                 Storage.Slot20 = 77
-                Exit Select
 
             Case 78
                 Me.Slot_20.BackgroundImage = My.Resources.num_78
                 Storage.Slot20 = 78
-                Exit Select
             Case 79
                 Me.Slot_20.BackgroundImage = My.Resources.num_79
                 Storage.Slot20 = 79
-                Exit Select
             Case 80
                 Me.Slot_20.BackgroundImage = My.Resources.num_80
                 Storage.Slot20 = 80
-                Exit Select
 
             Case 81
                 Me.Slot_20.BackgroundImage = My.Resources.num_81
                 Storage.Slot20 = 81
-                Exit Select
             Case 82
                 Me.Slot_20.BackgroundImage = My.Resources.num_82
                 Storage.Slot20 = 82
-                Exit Select
             Case 83
                 Me.Slot_20.BackgroundImage = My.Resources.num_83
                 Storage.Slot20 = 83
-                Exit Select
             Case 84
                 Me.Slot_20.BackgroundImage = My.Resources.num_84
                 Storage.Slot20 = 84
-                Exit Select
             Case 85
                 Me.Slot_20.BackgroundImage = My.Resources.num_85
                 Storage.Slot20 = 85
-                Exit Select
             Case 86
                 Me.Slot_20.BackgroundImage = My.Resources.num_86
                 Storage.Slot20 = 86
-                Exit Select
             Case 87
                 Me.Slot_20.BackgroundImage = My.Resources.num_87
                 Storage.Slot20 = 87
-                Exit Select
             Case 88
                 Me.Slot_20.BackgroundImage = My.Resources.num_88
                 Storage.Slot20 = 88
-                Exit Select
             Case 89
                 Me.Slot_20.BackgroundImage = My.Resources.num_89
                 Storage.Slot20 = 89
-                Exit Select
             Case 90
                 Me.Slot_20.BackgroundImage = My.Resources.num_90
                 Storage.Slot20 = 90
-                Exit Select
             Case 91
                 Me.Slot_20.BackgroundImage = My.Resources.num_91
                 Storage.Slot20 = 91
-                Exit Select
             Case 92
                 Me.Slot_20.BackgroundImage = My.Resources.num_92
                 Storage.Slot20 = 92
-                Exit Select
             Case 93
                 Me.Slot_20.BackgroundImage = My.Resources.num_93
                 Storage.Slot20 = 93
-                Exit Select
             Case 94
                 Me.Slot_20.BackgroundImage = My.Resources.num_94
                 Storage.Slot20 = 94
-                Exit Select
             Case 95
                 Me.Slot_20.BackgroundImage = My.Resources.num_95
                 Storage.Slot20 = 95
-                Exit Select
             Case 96
                 Me.Slot_20.BackgroundImage = My.Resources.num_96
                 Storage.Slot20 = 96
-                Exit Select
             Case 97
                 Me.Slot_20.BackgroundImage = My.Resources.num_97
                 Storage.Slot20 = 97
-                Exit Select
 
             Case 98
                 Me.Slot_20.BackgroundImage = My.Resources.num_98
                 Storage.Slot20 = 98
-                Exit Select
 
             Case 99
                 Me.Slot_20.BackgroundImage = My.Resources.num_99
                 Storage.Slot20 = 99
-                Exit Select
             ' 100 is the first value past the number range and marks the money tile. Showing
             ' Money_Box2 and setting s20SpecialAction1 happen together in this branch. The game
             ' acts on the flag later, not during this method.
@@ -445,7 +346,6 @@ Partial Public Class frmGame
                 Storage.Slot20 = 100
                 Storage.s20SpecialAction1 = True
 
-                Exit Select
 
             ' 101 shows Star_Box and sets s20SpecialAction2. Because 102 shows the same Star_Box
             ' picture, the screen alone cannot tell 101 from 102. Only the stored number in
@@ -454,13 +354,11 @@ Partial Public Class frmGame
                 Me.Slot_20.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot20 = 101
                 Storage.s20SpecialAction2 = True
-                Exit Select
             ' 102 shares the star picture and the s20SpecialAction2 flag with 101.
             Case 102
                 Me.Slot_20.BackgroundImage = My.Resources.Star_Box
                 Storage.Slot20 = 102
                 Storage.s20SpecialAction2 = True
-                Exit Select
         End Select
 
     End Sub

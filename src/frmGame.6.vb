@@ -1,8 +1,6 @@
 Partial Public Class frmGame
     Inherits System.Windows.Forms.Form
 
-#Region "Spinners"
-#Region "Number Spinners"
     ''' <summary>
     ''' Shows the tile for the value already held in Storage.Slot4 on the Slot_4 picture box. Values
     ''' 1 to 99 pick the matching numbered image. Values 100 to 102 pick a special image, and 100
@@ -335,6 +333,4 @@ Partial Public Class frmGame
                 Storage.s4SpecialAction2 = True
         End Select
     End Sub
-#End Region
-#End Region
 End Class

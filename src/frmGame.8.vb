@@ -1,7 +1,6 @@
 Partial Public Class frmGame
     Inherits System.Windows.Forms.Form
 
-#Region "Reels"
     ''' <summary>
     ''' Shows the tile for the current Storage.Slot6 value in Slot_6. Values 1 to 99 pick the
     ''' matching num_ image, and 100 to 102 pick a special tile and raise a bonus flag. Any other
@@ -336,6 +335,5 @@ Partial Public Class frmGame
         End Select
     End Sub
 
-#End Region
 
 End Class

@@ -1,13 +1,11 @@
 Partial Public Class frmGame
     Inherits Form
 
-#Region "Variables"
-#End Region
 #Region "Load Slots"
     ''' <summary>
     ''' Shows the picture for the seventh slot from Me.Storage.Slot7. For the two top tile kinds it
     ''' also raises a bonus flag in Storage. Each handled case writes back the value that selected
-    ''' it, so a call never changes Slot7 itself. For example, a stored 42 gives imgRand 41 and
+    ''' it, so a call never changes Slot7 itself. For example, a stored 42 gives tileIndex 41 and
     ''' picture num_42, and Slot7 stays 42. Values below 1 or above 102 match no case, so the
     ''' picture, Slot7 and every flag keep their earlier state.
     ''' </summary>
@@ -15,13 +13,13 @@ Partial Public Class frmGame
         ' Storage must be assigned before this runs, or this line throws a NullReferenceException.
         ' The minus one turns the stored value into a zero-based case key: stored 1 maps to Case
         ' 0, stored 100 to Case 99 and stored 102 to Case 101.
-        Dim imgRand As Integer = Me.Storage.Slot7 - 1
+        Dim tileIndex As Integer = Me.Storage.Slot7 - 1
 
         ' Cases 0 to 98 are the numbered tiles. Each uses resource num_NN, where NN is the stored
         ' value padded to two digits. The case key, the resource name and the written-back value
         ' all come from one stored value, so adding or renumbering a tile means changing all three
         ' together.
-        Select Case imgRand
+        Select Case tileIndex
             Case 0
                 Slot_7.BackgroundImage = My.Resources.num_01
                 ' Writes back the value that selected this case. Repeated calls therefore show the
@@ -335,7 +333,6 @@ Partial Public Class frmGame
                 Me.Storage.Slot7 = 101
                 ' Like the money flag, this one is set here and never cleared by this method.
                 Me.Storage.s7SpecialAction2 = True
-                Exit Select
             Case 101
                 Slot_7.BackgroundImage = My.Resources.Star_Box
                 Me.Storage.Slot7 = 102
