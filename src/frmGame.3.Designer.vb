@@ -1,4 +1,0 @@
-Partial Class frmGame
-    Inherits System.Windows.Forms.Form
-
-End Class
